@@ -1,5 +1,5 @@
-' Each test runs input through isValid and then hasBothRandN on the same variable,
-' as frmMain.btnSubmit_Click joins them.
+' The Submit tests run input through isValid and, where it passes, hasBothRandN on the
+' same variable, as frmMain.btnSubmit_Click joins them.
 Public Class frmMainTests
 
     <Fact>
